@@ -167,4 +167,16 @@ Partial Public Class Home_Form
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A ListView that paints through a back buffer, so the log list does not flicker as rows are
+    ''' added.
+    ''' </summary>
+    Public Class Listview_NoFlicker
+        Inherits System.Windows.Forms.ListView
+
+        Public Sub New()
+            Me.DoubleBuffered = True
+        End Sub
+    End Class
+
 End Class
