@@ -168,6 +168,19 @@ Partial Public Class Home_Form
     End Sub
 
     ''' <summary>
+    ''' Keeps the port list current: when the number of serial ports that the system has differs
+    ''' from the last count, that count is stored and cbbCOMPorts is refilled with their names.
+    ''' </summary>
+    Private Sub Com_Check_Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Com_Check_Timer.Tick
+        Dim Poorten As String() = System.IO.Ports.SerialPort.GetPortNames()
+        If Poorten.Length <> Aantal_Serial_Poort Then
+            Aantal_Serial_Poort = Poorten.Length
+            cbbCOMPorts.Items.Clear()
+            cbbCOMPorts.Items.AddRange(Poorten)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' A ListView that paints through a back buffer, so the log list does not flicker as rows are
     ''' added.
     ''' </summary>
