@@ -168,15 +168,18 @@ Partial Public Class Home_Form
     End Sub
 
     ''' <summary>
-    ''' Keeps the port list current: when the number of serial ports that the system has differs
-    ''' from the last count, that count is stored and cbbCOMPorts is refilled with their names.
+    ''' Keeps the port list current: when the number or the names of the system's serial ports
+    ''' differ from the list, the count is stored and cbbCOMPorts is refilled with their names. The
+    ''' chosen port stays chosen while it is still there.
     ''' </summary>
     Private Sub Com_Check_Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Com_Check_Timer.Tick
         Dim Poorten As String() = System.IO.Ports.SerialPort.GetPortNames()
-        If Poorten.Length <> Aantal_Serial_Poort Then
+        If Poorten.Length <> Aantal_Serial_Poort OrElse Not Poorten.SequenceEqual(cbbCOMPorts.Items.Cast(Of String)()) Then
+            Dim Gekozen As Object = cbbCOMPorts.SelectedItem
             Aantal_Serial_Poort = Poorten.Length
             cbbCOMPorts.Items.Clear()
             cbbCOMPorts.Items.AddRange(Poorten)
+            cbbCOMPorts.SelectedItem = Gekozen
         End If
     End Sub
 

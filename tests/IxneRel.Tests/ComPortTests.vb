@@ -19,21 +19,22 @@ Public Class ComPortTests
     End Function
 
     ' A socat pty link stands in for the clock's serial device.
-    Private Shared Function AddPort() As Process
-        Dim socat = Process.Start("socat", "pty,raw,echo=0,link=" & Link & " pty,raw,echo=0")
+    Private Shared Function AddPort(Optional path As String = Link) As Process
+        Dim socat = Process.Start("socat", "pty,raw,echo=0,link=" & path & " pty,raw,echo=0")
         Dim waited = 0
-        While Not File.Exists(Link) AndAlso waited < 5000
+        While Not File.Exists(path) AndAlso waited < 5000
             Thread.Sleep(50)
             waited += 50
         End While
-        Assert.True(File.Exists(Link))
+        Assert.True(File.Exists(path))
         Return socat
     End Function
 
-    Private Shared Sub RemovePort(socat As Process)
+    Private Shared Sub RemovePort(socat As Process, Optional path As String = Link)
+        If socat.HasExited Then Return
         socat.Kill()
         socat.WaitForExit()
-        File.Delete(Link)
+        File.Delete(path)
     End Sub
 
     <Fact>
@@ -55,19 +56,36 @@ Public Class ComPortTests
                 Assert.Contains(Link, ListedPorts(form))
             End Using
         Finally
-            If Not socat.HasExited Then RemovePort(socat)
+            RemovePort(socat)
         End Try
     End Sub
 
+    ' One port swapped for another between two ticks leaves the count as it was; a port plugged in
+    ' beside the chosen one must not drop the user's choice.
     <Fact>
-    Public Sub Tick_WithTheSameNumberOfPorts_LeavesTheList()
-        Using form As New IxneRel.Home_Form()
-            Tick(form)
-            form.cbbCOMPorts.Items.Clear()
-            form.cbbCOMPorts.Items.Add("kept")
-            Tick(form)
-            Assert.Equal(New String() {"kept"}, ListedPorts(form))
-        End Using
+    Public Sub Tick_FollowsASwappedPort_AndKeepsTheChosenPort()
+        Const Other As String = "/dev/ttyUSB7"
+        Dim socat = AddPort()
+        Dim other7 As Process = Nothing
+        Try
+            Using form As New IxneRel.Home_Form()
+                Tick(form)
+                RemovePort(socat)
+                other7 = AddPort(Other)
+                Tick(form)
+                Assert.DoesNotContain(Link, ListedPorts(form))
+                Assert.Equal(SerialPort.GetPortNames(), ListedPorts(form))
+
+                form.cbbCOMPorts.SelectedItem = Other
+                socat = AddPort()
+                Tick(form)
+                Assert.Contains(Link, ListedPorts(form))
+                Assert.Equal(Other, form.cbbCOMPorts.SelectedItem)
+            End Using
+        Finally
+            RemovePort(socat)
+            If other7 IsNot Nothing Then RemovePort(other7, Other)
+        End Try
     End Sub
 
 End Class
