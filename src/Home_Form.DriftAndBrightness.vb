@@ -1,10 +1,7 @@
-' Declares the form's controls and components as WithEvents fields, so handler methods elsewhere
-' in the partial class can bind to their events with Handles clauses. The fields cover the
-' transfer log and its list, context menus for the status, buffer and log lists, the
-' synchronisation and drift-correction inputs and buttons, the day and night brightness settings
-' with their switch-time pickers, and the custom-colour buttons. Two BackgroundWorkers and a
-' Windows Forms timer supply background and periodic work. This part holds no logic and assigns no
-' values.
+' Declares the labels and the total-difference box of the Data group's drift readings, and the
+' Led/Tube tab's day and night brightness boxes with their labels, trigger labels, "Dim at Night"
+' label and colour-interval "Minutes" label. All are Protected Friend WithEvents fields. This part
+' holds no logic and assigns no values.
 Imports Microsoft.Win32
 Imports System.ComponentModel
 Imports System.IO.Ports
