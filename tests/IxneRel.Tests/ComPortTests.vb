@@ -66,12 +66,12 @@ Public Class ComPortTests
     Public Sub Tick_FollowsASwappedPort_AndKeepsTheChosenPort()
         Const Other As String = "/dev/ttyUSB7"
         Dim socat = AddPort()
-        Dim other7 As Process = Nothing
+        Dim otherSocat As Process = Nothing
         Try
             Using form As New IxneRel.Home_Form()
                 Tick(form)
                 RemovePort(socat)
-                other7 = AddPort(Other)
+                otherSocat = AddPort(Other)
                 Tick(form)
                 Assert.DoesNotContain(Link, ListedPorts(form))
                 Assert.Equal(SerialPort.GetPortNames(), ListedPorts(form))
@@ -84,7 +84,7 @@ Public Class ComPortTests
             End Using
         Finally
             RemovePort(socat)
-            If other7 IsNot Nothing Then RemovePort(other7, Other)
+            If otherSocat IsNot Nothing Then RemovePort(otherSocat, Other)
         End Try
     End Sub
 
