@@ -4,7 +4,8 @@
 ' soon as the form is constructed. Its DataReceived, ErrorReceived and PinChanged events are
 ' raised on a thread-pool thread rather than the UI thread, so any handler attached to it must
 ' marshal back, for example through Invoke, before touching these controls. Dispose then runs the
-' disposal chain when the form closes.
+' disposal chain when the form closes. This part also holds the port list's timer handler and the
+' log list's Listview_NoFlicker type.
 Imports System.IO.Ports
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
